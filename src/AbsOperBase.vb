@@ -11,7 +11,7 @@ Public MustInherit Class AbsOperBase
 		' If either check fails, the StepHolder is returned with no step added.
 		If Not insideAbs.hasVariableNoConst Then
 			If insideAbs.numberOfTerms = 1 Then
-                Dim anExprHolder As New ExprStr(insideAbs.getExpr(0).str)
+                Dim anExprHolder As ExprStr = insideAbs.getExpr(0)
 				ret.startPoly = beforeabs
 				ret.endPoly = afterabs
                 Dim url As String = "The_Real_Number_System.htm#Absolute_Value"
